@@ -44,4 +44,14 @@ Namespace My
             End Get
         End Property
     End Class
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        Friend ReadOnly Property Settings() As Global.MySQL_Connector_Version_Check.My.MySettings
+            Get
+                Return Global.MySQL_Connector_Version_Check.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
