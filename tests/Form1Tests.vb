@@ -34,4 +34,31 @@ Public Class Form1Tests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub StartUpShowsRegisteredDriversAvailableAndTheOthersMissing()
+        Registry.LocalMachine.CreateSubKey(DriversKey).SetValue("MySQL ODBC 5.3 Unicode Driver", "Installed")
+        Registry.LocalMachine.CreateSubKey(DriversKey).SetValue("MySQL ODBC 5.1 Driver", "Installed")
+        Using Form As New Form1()
+            Form.Show()
+            AssertBox(Form, "txt53", "Disponível", Color.LightGreen)
+            AssertBox(Form, "txt52", "Não disponível", Color.Orange)
+            AssertBox(Form, "txt51", "Disponível", Color.LightGreen)
+            AssertBox(Form, "txt351", "Não disponível", Color.Orange)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RefreshFollowsADriverRegisteredAndRemovedWhileTheWindowIsOpen()
+        Using Form As New Form1()
+            Form.Show()
+            Dim Refresh As Button = Form.Controls("Button1")
+            Registry.LocalMachine.CreateSubKey(DriversKey).SetValue("MySQL ODBC 3.51 Driver", "Installed")
+            Refresh.PerformClick()
+            AssertBox(Form, "txt351", "Disponível", Color.LightGreen)
+            Registry.LocalMachine.CreateSubKey(DriversKey).DeleteValue("MySQL ODBC 3.51 Driver")
+            Refresh.PerformClick()
+            AssertBox(Form, "txt351", "Não disponível", Color.Orange)
+        End Using
+    End Sub
 End Class
