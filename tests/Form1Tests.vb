@@ -37,8 +37,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub StartUpShowsRegisteredDriversAvailableAndTheOthersMissing()
-        Registry.LocalMachine.CreateSubKey(DriversKey).SetValue("MySQL ODBC 5.3 Unicode Driver", "Installed")
-        Registry.LocalMachine.CreateSubKey(DriversKey).SetValue("MySQL ODBC 5.1 Driver", "Installed")
+        Using Drivers As RegistryKey = Registry.LocalMachine.CreateSubKey(DriversKey)
+            Drivers.SetValue("MySQL ODBC 5.3 Unicode Driver", "Installed")
+            Drivers.SetValue("MySQL ODBC 5.1 Driver", "Installed")
+        End Using
         Using Form As New Form1()
             Form.Show()
             AssertBox(Form, "txt53", "Disponível", Color.LightGreen)
@@ -50,13 +52,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub RefreshFollowsADriverRegisteredAndRemovedWhileTheWindowIsOpen()
-        Using Form As New Form1()
+        Using Form As New Form1(), Drivers As RegistryKey = Registry.LocalMachine.CreateSubKey(DriversKey)
             Form.Show()
             Dim Refresh As Button = Form.Controls("Button1")
-            Registry.LocalMachine.CreateSubKey(DriversKey).SetValue("MySQL ODBC 3.51 Driver", "Installed")
+            Drivers.SetValue("MySQL ODBC 3.51 Driver", "Installed")
             Refresh.PerformClick()
             AssertBox(Form, "txt351", "Disponível", Color.LightGreen)
-            Registry.LocalMachine.CreateSubKey(DriversKey).DeleteValue("MySQL ODBC 3.51 Driver")
+            Drivers.DeleteValue("MySQL ODBC 3.51 Driver")
             Refresh.PerformClick()
             AssertBox(Form, "txt351", "Não disponível", Color.Orange)
         End Using
